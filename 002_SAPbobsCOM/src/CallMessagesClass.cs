@@ -1,0 +1,55 @@
+using System;
+using System.Collections;
+using System.Reflection;
+using System.Runtime.InteropServices;
+
+namespace SAPbobsCOM
+{
+    /// <summary>
+    ///The CoClass CallMessagesClass.</summary>
+    [ComImport()]
+    [DefaultMemberAttribute("Item")]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterfaceAttribute(ClassInterfaceType.None)]
+    [GuidAttribute("914845C0-9411-4A9C-9D0D-DC85177ACFA9")]
+    public class CallMessagesClass : ICallMessages, CallMessages, IEnumerable
+    {
+        /// <summary>
+        ///The NewEnum.</summary>
+        [DispId(-4)]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
+        [return: MarshalAsAttribute(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, C" +
+            "ustomMarshalers, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a" +
+            "3a")]
+        public virtual extern IEnumerator GetEnumerator();
+
+        /// <summary>
+        ///The CallMessage item.</summary>
+        [DispId(0)]
+        [return: MarshalAsAttribute(UnmanagedType.Interface)]
+        public virtual extern CallMessage Item([In()][MarshalAs(UnmanagedType.Struct)] object vtIndex);
+
+        /// <summary>
+        ///The Add function.</summary>
+        [DispId(2)]
+        [return: MarshalAsAttribute(UnmanagedType.Interface)]
+        public virtual extern CallMessage Add();
+
+        /// <summary>
+        ///The ToXMLFile function.</summary>
+        [DispId(3)]
+        public virtual extern void ToXMLFile([In()][MarshalAs(UnmanagedType.BStr)] string bstrFileName);
+
+        /// <summary>
+        ///The ToXMLString function.</summary>
+        [DispId(4)]
+        [return: MarshalAsAttribute(UnmanagedType.BStr)]
+        public virtual extern string ToXMLString();
+
+        /// <summary>
+        ///The GetXMLSchema function.</summary>
+        [DispId(5)]
+        [return: MarshalAsAttribute(UnmanagedType.BStr)]
+        public virtual extern string GetXMLSchema();
+    }
+}
