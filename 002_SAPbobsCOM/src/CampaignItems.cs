@@ -1,0 +1,45 @@
+using System.Collections;
+using System.Runtime.InteropServices;
+
+namespace SAPbobsCOM
+{
+    [ComImport()]
+    [GuidAttribute("F3534B92-B3EC-4C4B-AFF8-37A71A65D226")]
+    public interface ICampaignItems : IEnumerable
+    {
+        [DispId(-4)]
+        [return: MarshalAsAttribute(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, C" +
+            "ustomMarshalers, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a" +
+            "3a")]
+        new IEnumerator GetEnumerator();
+
+        [DispId(0)]
+        [return: MarshalAsAttribute(UnmanagedType.Interface)]
+        CampaignItem Item([In()][MarshalAs(UnmanagedType.Struct)] object vtIndex);
+
+        [DispId(2)]
+        [return: MarshalAsAttribute(UnmanagedType.Interface)]
+        CampaignItem Add();
+
+        [DispId(3)]
+        void ToXMLFile([In()][MarshalAs(UnmanagedType.BStr)] string bstrFileName);
+
+        [DispId(4)]
+        [return: MarshalAsAttribute(UnmanagedType.BStr)]
+        string ToXMLString();
+
+        [DispId(5)]
+        [return: MarshalAsAttribute(UnmanagedType.BStr)]
+        string GetXMLSchema();
+
+        [DispId(6)]
+        void Remove([In()][MarshalAs(UnmanagedType.Struct)] object vtIndex);
+    }
+
+    [ComImport()]
+    [GuidAttribute("F3534B92-B3EC-4C4B-AFF8-37A71A65D226")]
+    [CoClassAttribute(typeof(CampaignItemsClass))]
+    public interface CampaignItems : ICampaignItems
+    {
+    }
+}
