@@ -52,6 +52,7 @@ Public Class IXVINOR_GZip
         Dim FichierACompresser As FileStream = Nothing
         Dim FichierCompresse As FileStream = Nothing
 
+        Try
         'Ouverture du fichier à compresser
         FichierACompresser = New FileStream(NomFichierACompresser, FileMode.Open, FileAccess.Read, FileShare.Read)
 
@@ -70,10 +71,12 @@ Public Class IXVINOR_GZip
         'Compression des données du fichier
         Compresser.Write(ByteFileData, 0, ByteFileData.Length)
 
+        Finally
         'Fermeture de tous les fichiers ouverts
         If FichierACompresser IsNot Nothing Then FichierACompresser.Close()
         If Compresser IsNot Nothing Then Compresser.Close()
         If FichierCompresse IsNot Nothing Then FichierCompresse.Close()
+        End Try
     End Sub
 
     Public Shared Sub FileDecompress(ByVal sArchiveFile As String, ByVal sDecompressedFile As String)
@@ -84,6 +87,7 @@ Public Class IXVINOR_GZip
         Dim nBufferLen As Int32
         Dim aBuffer() As Byte
 
+        Try
         pArchiveStream = New FileStream(sArchiveFile, FileMode.Open, FileAccess.Read, FileShare.Read)
 
         ' 2. Création du flux de décompression
@@ -104,9 +108,11 @@ Public Class IXVINOR_GZip
 
         pDestinationStream.Write(aBuffer, 0, nBufferLen)
 
+        Finally
         If pArchiveStream IsNot Nothing Then pArchiveStream.Close()
         If pDecompressionStream IsNot Nothing Then pDecompressionStream.Close()
         If pDestinationStream IsNot Nothing Then pDestinationStream.Close()
+        End Try
 
     End Sub
 
@@ -382,7 +388,7 @@ Public Class IXVINOR_GZipMultiFiles
         While i < Files.Count AndAlso CType(Files.Item(i), File).FileName <> MyFileName
             i += 1
         End While
-        If CType(Files.Item(i), File).FileName = MyFileName Then
+        If i <= Files.Count AndAlso CType(Files.Item(i), File).FileName = MyFileName Then
             Dim MyStream As New FileStream(pDestination, FileMode.Create)
             MyStream.Write(CType(Files.Item(i), File).Data, 0, CType(Files.Item(i), File).Data.Length)
             MyStream.Close()
@@ -403,8 +409,12 @@ Public Class IXVINOR_GZipMultiFiles
         Dim aFile As IXVINOR_GZipMultiFiles.File
         Dim aDestPath As String
         Dim aTargetFile As FileStream
+        Dim aDestRoot As String = Path.GetFullPath(pDestinationPath & "\")
         '----------------------------------------------------------------------------------------------
         For Each aFile In Files   'ajout des sous dossiers et fichiers le composant
+            'refus d'un fichier dont le nom (..\) sortirait du dossier destination
+            If Not Path.GetFullPath(pDestinationPath & "\" & aFile.FileName).StartsWith(aDestRoot, StringComparison.Ordinal) Then _
+                Throw New System.Exception("Fichier " & aFile.FileName & " hors du dossier destination " & pDestinationPath)
             If aFile.FileName.Contains("\") Then
                 aDestPath = pDestinationPath & "\" & aFile.FileName.Substring _
                                             (0, aFile.FileName.LastIndexOf("\"))
@@ -488,7 +498,7 @@ Public Class IXVINOR_GZipMultiFiles
     End Sub
     Public Sub ReadFromGz(ByVal pGzFileName As String, Optional ByVal DecryptPassword As String = "")
         ' Read content into Stream 
-        Dim sourceFileStream As New FileStream(pGzFileName, FileMode.Open)
+        Dim sourceFileStream As New FileStream(pGzFileName, FileMode.Open, FileAccess.Read, FileShare.Read)
 
         ' Decompression Stream
         Dim semiMemoryStream As GZipStream = Nothing
@@ -497,6 +507,7 @@ Public Class IXVINOR_GZipMultiFiles
 
         ' Décompression du gzFile + copy dans un nouveau memoryStream
         Dim memoryStream As New MemoryStream()
+        Try
         If DecryptPassword <> "" Then
             'Here the given file is encrypted.
             'Déclaration des variables
@@ -563,8 +574,10 @@ Public Class IXVINOR_GZipMultiFiles
             semiMemoryStream.Close()
         End If
 
+        Finally
         ' Close the FileStream object.
         sourceFileStream.Close()
+        End Try
         'Ecriture du Buffer décompressé vers le MemoryStream
         memoryStream.Write(gzFile, 0, CInt(gzFileLength))
 

@@ -23,6 +23,21 @@ Public Class GZipMultiFilesTests
     End Sub
 
     <Fact>
+    Public Sub ExportAllFiles_RefusesANameLeavingTheDestination()
+        Directory.CreateDirectory(Root & "\src")
+        IO.File.WriteAllText(Root & "\outside.txt", "above")
+        Dim packer As New IXVINOR_GZipMultiFiles()
+        packer.BasePath = Root & "\src\"
+        packer.AddFile("..\outside.txt")
+        packer.WriteToGz(Root & "\pack.gz")
+        Dim archive As New IXVINOR_GZipMultiFiles()
+        archive.ReadFromGz(Root & "\pack.gz")
+        Dim ex As Exception = Assert.Throws(Of Exception)(Sub() archive.ExportAllFiles(Root & "\out\dst"))
+        Assert.Contains("..\outside.txt", ex.Message)
+        Assert.False(IO.File.Exists(Root & "\out\outside.txt"))
+    End Sub
+
+    <Fact>
     Public Sub WriteToGz_WithPassword_ReadsBackOnlyWithThatPassword()
         Dim packed As String = PackSource("secret")
         Dim archive As New IXVINOR_GZipMultiFiles()
@@ -30,7 +45,6 @@ Public Class GZipMultiFilesTests
         archive.ExportAllFiles(Root & "\dst")
         Assert.Equal("first", IO.File.ReadAllText(Root & "\dst\a.txt"))
         Assert.Equal(New Byte() {0, 255, 10, 13}, IO.File.ReadAllBytes(Root & "\dst\sub\deeper\b.bin"))
-        ' Last: a refused read leaves the archive open
         Assert.ThrowsAny(Of CryptographicException)(Sub() archive.ReadFromGz(packed, "wrong"))
     End Sub
 
