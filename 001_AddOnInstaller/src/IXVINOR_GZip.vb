@@ -13,36 +13,34 @@ Public Class IXVINOR_GZip
         ' Attention : Avec le mode compatible, le code DEV++ donne un résultat diffèrent
         ' si certains caractères spéciaux sont contenus dans la chaine pStr
         '===============================================================================
-        If True Then
-            Dim objMd5 As New MD5CryptoServiceProvider()
-            Dim bSrc() As Byte
-            Dim bMD5() As Byte
-            If pModeCompatible Then
-                Dim sbuilder As New StringBuilder()
-                Dim b As Byte
+        Dim objMd5 As New MD5CryptoServiceProvider()
+        Dim bSrc() As Byte
+        Dim bMD5() As Byte
+        If pModeCompatible Then
+            Dim sbuilder As New StringBuilder()
+            Dim b As Byte
 
-                bSrc = System.Text.Encoding.Default.GetBytes(pStr)
-                bMD5 = objMd5.ComputeHash(bSrc)
-                objMd5.Clear()
-                For Each b In bMD5
-                    If b > &HF Then
-                        sbuilder.Append(Hex(b))
-                    Else
-                        sbuilder.Append("0")
-                        sbuilder.Append(Hex(b))
-                    End If
-                Next
-                '----------------------------------------------
-                Return sbuilder.ToString.ToLower()
-                '----------------------------------------------
-            Else
-                bSrc = System.Text.Encoding.UTF8.GetBytes(pStr)
-                bMD5 = objMd5.ComputeHash(bSrc)
-                objMd5.Clear()
-                '----------------------------------------------
-                Return Convert.ToBase64String(bMD5)
-                '----------------------------------------------
-            End If
+            bSrc = System.Text.Encoding.Default.GetBytes(pStr)
+            bMD5 = objMd5.ComputeHash(bSrc)
+            objMd5.Clear()
+            For Each b In bMD5
+                If b > &HF Then
+                    sbuilder.Append(Hex(b))
+                Else
+                    sbuilder.Append("0")
+                    sbuilder.Append(Hex(b))
+                End If
+            Next
+            '----------------------------------------------
+            Return sbuilder.ToString.ToLower()
+            '----------------------------------------------
+        Else
+            bSrc = System.Text.Encoding.UTF8.GetBytes(pStr)
+            bMD5 = objMd5.ComputeHash(bSrc)
+            objMd5.Clear()
+            '----------------------------------------------
+            Return Convert.ToBase64String(bMD5)
+            '----------------------------------------------
         End If
 
     End Function
