@@ -128,18 +128,18 @@ Public Class IXVINOR_GZip
     Public Shared Sub BytesToGzFile(ByRef pBytes() As Byte, ByVal pDestinationFile As String, _
                                     Optional ByVal EncryptPassword As String = "")
 
-        Dim semiMemoryStream As GZipStream
+        Dim zipStream As GZipStream
         Dim isoEncoder As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         Dim pCryptedBytes() As Byte = pBytes
-        semiMemoryStream = Nothing
+        zipStream = Nothing
         '----------------------------------------------------------------------------------------------------
         If EncryptPassword = "" Then
-            Dim semiMemoryFile As FileStream = Nothing
-            semiMemoryFile = New FileStream(pDestinationFile, FileMode.Create, FileAccess.Write, FileShare.Read)
-            semiMemoryStream = New GZipStream(semiMemoryFile, CompressionMode.Compress)
-            semiMemoryStream.Write(pCryptedBytes, 0, pCryptedBytes.Length)
-            If semiMemoryStream IsNot Nothing Then semiMemoryStream.Close()
-            If semiMemoryFile IsNot Nothing Then semiMemoryFile.Close()
+            Dim destinationFileStream As FileStream = Nothing
+            destinationFileStream = New FileStream(pDestinationFile, FileMode.Create, FileAccess.Write, FileShare.Read)
+            zipStream = New GZipStream(destinationFileStream, CompressionMode.Compress)
+            zipStream.Write(pCryptedBytes, 0, pCryptedBytes.Length)
+            If zipStream IsNot Nothing Then zipStream.Close()
+            If destinationFileStream IsNot Nothing Then destinationFileStream.Close()
         Else
             'Déclaration des variables
             Dim EncodedPassword As String = MD5("¨$" & EncryptPassword & "¤ ", False)
@@ -152,10 +152,10 @@ Public Class IXVINOR_GZip
             memoryStream = New MemoryStream()
 
             ' Use zipStream to compress the data to the memory stream.
-            semiMemoryStream = New GZipStream(memoryStream, CompressionMode.Compress)
-            semiMemoryStream.Write(pCryptedBytes, 0, pCryptedBytes.Length)
-            semiMemoryStream.Flush()
-            semiMemoryStream.Close()
+            zipStream = New GZipStream(memoryStream, CompressionMode.Compress)
+            zipStream.Write(pCryptedBytes, 0, pCryptedBytes.Length)
+            zipStream.Flush()
+            zipStream.Close()
 
             ' Store the compressed data into our Byte array variable.
             pCryptedBytes = memoryStream.ToArray
@@ -195,8 +195,8 @@ Public Class IXVINOR_GZip
     Public Shared Function GzFileToBytes(ByVal pSourceFile As String, _
                                     Optional ByVal DecryptPassword As String = "") As Byte()
 
-        Dim semiMemoryStream As GZipStream = Nothing
-        Dim fileLength As IO.FileInfo
+        Dim zipStream As GZipStream = Nothing
+        Dim sourceFileInfo As IO.FileInfo
         Dim nDataLen As Int32
         Dim pBuffer() As Byte
         Dim sourceFileStream As FileStream = Nothing
@@ -209,16 +209,16 @@ Public Class IXVINOR_GZip
                 'Ouverture de l'archive au format GZip
                 sourceFileStream = New FileStream(pSourceFile, FileMode.Open, FileAccess.Read, FileShare.Read)
                 ' Création du flux de décompression
-                semiMemoryStream = New GZipStream(sourceFileStream, CompressionMode.Decompress)
+                zipStream = New GZipStream(sourceFileStream, CompressionMode.Decompress)
                 'Création d'un tableau de longueur de buffer vingt fois celle du fichier Compressé (en octets)
                 'on obtient ainsi la longueur maxi du fichier décompressé
-                fileLength = New FileInfo(pSourceFile)
-                ReDim pBuffer(Convert.ToInt32(fileLength.Length) * 20)
+                sourceFileInfo = New FileInfo(pSourceFile)
+                ReDim pBuffer(Convert.ToInt32(sourceFileInfo.Length) * 20)
 
                 'Décompression du  fichier dans le buffer
-                nDataLen = ReadAllBytesFromStream(semiMemoryStream, pBuffer)
+                nDataLen = ReadAllBytesFromStream(zipStream, pBuffer)
                 If sourceFileStream IsNot Nothing Then sourceFileStream.Close()
-                If semiMemoryStream IsNot Nothing Then semiMemoryStream.Close()
+                If zipStream IsNot Nothing Then zipStream.Close()
 
                 GzFileToBytes = pBuffer
             Else
@@ -266,17 +266,17 @@ Public Class IXVINOR_GZip
                 decryptedFileStream.Position = 0
 
                 ' Decompress the ziped data from the memory stream
-                semiMemoryStream = New GZipStream(decryptedFileStream, CompressionMode.Decompress)
+                zipStream = New GZipStream(decryptedFileStream, CompressionMode.Decompress)
                 ReDim pBuffer(1)  'necessaire dans le cas ou il y a un seul fichier compressé pour initialiser pBuffer
                 'hors l'appel de Read All bytes from stream ajuste la taille de pBuffer
 
                 ' Decompress the data from the memorystream into the Buffer
-                nDataLen = ReadAllBytesFromStream(semiMemoryStream, pBuffer)
+                nDataLen = ReadAllBytesFromStream(zipStream, pBuffer)
 
                 ' Close the crypto & memory streams
                 cryptoStream.Close()
                 ' Close the zip stream.
-                semiMemoryStream.Close()
+                zipStream.Close()
                 ' Close the FileStream object.
                 If sourceFileStream IsNot Nothing Then sourceFileStream.Close()
                 'Return the decrypted data from the Buffer
@@ -285,7 +285,7 @@ Public Class IXVINOR_GZip
             '------------------------------------------------------------------------------------------------------
         Catch ex As Exception
             If sourceFileStream IsNot Nothing Then sourceFileStream.Close()
-            If semiMemoryStream IsNot Nothing Then semiMemoryStream.Close()
+            If zipStream IsNot Nothing Then zipStream.Close()
             Throw
         End Try
 
@@ -438,15 +438,15 @@ Public Class IXVINOR_GZipMultiFiles
         Dim tGzFile() As Byte = MemStream.GetBuffer()
 
         ' Compression du tableau de byte en format gz via un memorystream.
-        Dim semimemorystream As New MemoryStream
-        Dim tGzFileComp As New GZipStream(semimemorystream, CompressionMode.Compress)
+        Dim memoryStream As New MemoryStream
+        Dim tGzFileComp As New GZipStream(memoryStream, CompressionMode.Compress)
         ' Put all data through gzip encoding
         tGzFileComp.Write(tGzFile, 0, tGzFile.Length)
         ' Close to flush the rest.
         tGzFileComp.Flush()
         tGzFileComp.Close()
         ' tGzFile contient le fichier compressé en GZIP
-        tGzFile = semimemorystream.ToArray()
+        tGzFile = memoryStream.ToArray()
 
         If EncryptPassword <> "" Then
             ' Begin the repetitive encryption code.
@@ -462,10 +462,10 @@ Public Class IXVINOR_GZipMultiFiles
             pKey = MonEncoder.GetBytes(EncodedPassword)
 
             ' Create a new DES crypto object.
-            Dim Trip As New TripleDESCryptoServiceProvider()
+            Dim TripleDESCryptoService As New TripleDESCryptoServiceProvider()
 
             ' Encrypt the data
-            cryptoTransform = Trip.CreateEncryptor(pKey, pVect)
+            cryptoTransform = TripleDESCryptoService.CreateEncryptor(pKey, pVect)
 
             ' Prepare the stream to where we will send the serialized data.
             destFileStream = New FileStream(pGzFileName, FileMode.Create, FileAccess.Write, FileShare.Read)
@@ -486,7 +486,7 @@ Public Class IXVINOR_GZipMultiFiles
             ' Close the Crypto stream
             cryptoStream.Close()
             'Close the memory stream
-            semimemorystream.Close()
+            memoryStream.Close()
         Else
             ' Use a stream to write the data to a file.
             Dim destinationStream As New FileStream(pGzFileName, FileMode.Create)
@@ -499,7 +499,7 @@ Public Class IXVINOR_GZipMultiFiles
         Dim sourceFileStream As New FileStream(pGzFileName, FileMode.Open, FileAccess.Read, FileShare.Read)
 
         ' Decompression Stream
-        Dim semiMemoryStream As GZipStream = Nothing
+        Dim zipStream As GZipStream = Nothing
         Dim gzFile() As Byte
         Dim gzFileLength As Long
 
@@ -548,28 +548,28 @@ Public Class IXVINOR_GZipMultiFiles
             decryptedFileStream.Position = 0
 
             ' Decompress the ziped data from the memory stream
-            semiMemoryStream = New GZipStream(decryptedFileStream, CompressionMode.Decompress)
+            zipStream = New GZipStream(decryptedFileStream, CompressionMode.Decompress)
             ReDim gzFile(gzFile.Length * 20)
             ' Décompression du fichier dans Buffer
-            gzFileLength = IXVINOR_GZip.ReadAllBytesFromStream(semiMemoryStream, gzFile)
+            gzFileLength = IXVINOR_GZip.ReadAllBytesFromStream(zipStream, gzFile)
 
             ' Close the crypto stream.
             cryptoStream.Close()
             ' Close the zip stream.
-            semiMemoryStream.Close()
+            zipStream.Close()
 
         Else
-            semiMemoryStream = New GZipStream(sourceFileStream, CompressionMode.Decompress)
+            zipStream = New GZipStream(sourceFileStream, CompressionMode.Decompress)
 
             'Création d'un tableau de longueur de buffer vingt fois celle du fichier Compressé (en octets)
             'on obtient ainsi la longueur maxi du fichier décompressé 
             ReDim gzFile(CInt(sourceFileStream.Length * 20))
 
             ' Décompression du  fichier dans Buffer
-            gzFileLength = IXVINOR_GZip.ReadAllBytesFromStream(semiMemoryStream, gzFile)
+            gzFileLength = IXVINOR_GZip.ReadAllBytesFromStream(zipStream, gzFile)
 
             ' Close the zip stream.
-            semiMemoryStream.Close()
+            zipStream.Close()
         End If
 
         Finally
