@@ -128,14 +128,12 @@ Public Class IXVINOR_GZip
     Public Shared Sub BytesToGzFile(ByRef pBytes() As Byte, ByVal pDestinationFile As String, _
                                     Optional ByVal EncryptPassword As String = "")
 
-        Dim zipStream As GZipStream
+        Dim zipStream As GZipStream = Nothing
         Dim isoEncoder As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         Dim pCryptedBytes() As Byte = pBytes
-        zipStream = Nothing
         '----------------------------------------------------------------------------------------------------
         If EncryptPassword = "" Then
-            Dim destinationFileStream As FileStream = Nothing
-            destinationFileStream = New FileStream(pDestinationFile, FileMode.Create, FileAccess.Write, FileShare.Read)
+            Dim destinationFileStream As New FileStream(pDestinationFile, FileMode.Create, FileAccess.Write, FileShare.Read)
             zipStream = New GZipStream(destinationFileStream, CompressionMode.Compress)
             zipStream.Write(pCryptedBytes, 0, pCryptedBytes.Length)
             If zipStream IsNot Nothing Then zipStream.Close()
@@ -197,7 +195,6 @@ Public Class IXVINOR_GZip
 
         Dim zipStream As GZipStream = Nothing
         Dim sourceFileInfo As IO.FileInfo
-        Dim nDataLen As Int32
         Dim pBuffer() As Byte
         Dim sourceFileStream As FileStream = Nothing
         Dim isoEncoder As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
@@ -216,7 +213,7 @@ Public Class IXVINOR_GZip
                 ReDim pBuffer(Convert.ToInt32(sourceFileInfo.Length) * 20)
 
                 'Décompression du  fichier dans le buffer
-                nDataLen = ReadAllBytesFromStream(zipStream, pBuffer)
+                ReadAllBytesFromStream(zipStream, pBuffer)
                 If sourceFileStream IsNot Nothing Then sourceFileStream.Close()
                 If zipStream IsNot Nothing Then zipStream.Close()
 
@@ -271,7 +268,7 @@ Public Class IXVINOR_GZip
                 'hors l'appel de Read All bytes from stream ajuste la taille de pBuffer
 
                 ' Decompress the data from the memorystream into the Buffer
-                nDataLen = ReadAllBytesFromStream(zipStream, pBuffer)
+                ReadAllBytesFromStream(zipStream, pBuffer)
 
                 ' Close the crypto & memory streams
                 cryptoStream.Close()
@@ -303,9 +300,6 @@ Public Class IXVINOR_GZip
                                                   ByRef buffer() As Byte) As Int32
         Dim iBuff As Int32
         Dim i As Int32 = 0
-        Dim c As Int32 = 0
-
-        iBuff = 0
 
         If buffer.Length < &H1000 Then
             Array.Resize(buffer, &H1000)
@@ -317,15 +311,14 @@ Public Class IXVINOR_GZip
                 Exit Do
             End If
             i += iBuff
-            c += iBuff
             If (buffer.Length < (i + &H1000)) Then
                 Array.Resize(buffer, 2 * buffer.Length)
             End If
         Loop
 
-        Array.Resize(buffer, c)
+        Array.Resize(buffer, i)
 
-        Return c
+        Return i
     End Function
 End Class
 
@@ -595,11 +588,7 @@ Public Class IXVINOR_GZipMultiFiles
     Public NotInheritable Class DeserialiseBinderAssemblyInvariant
         Inherits SerializationBinder
         Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
-            Dim MyAssemblyName As String
-            Dim MyClassName As String
             Dim MyTypeToDeserialise As Type = Nothing
-            MyAssemblyName = System.Reflection.Assembly.GetExecutingAssembly().FullName
-            MyClassName = GetType(File).FullName
             'Get Assembly name compatible et retourne le type correspondant dans l'assembly de compilation 
             If typeName.ToUpper.Contains("IXVINOR_GZIPMULTIFILES") Then
                 MyTypeToDeserialise = GetType(File)
