@@ -89,7 +89,7 @@ public class WTDFreightCollectionClass : SAPbobsCOM.IWTDFreightCollection, SAPbo
 [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 [System.Runtime.InteropServices.Guid("766853BA-2C5C-4654-B428-C3ED98E05333")]
 [System.Runtime.InteropServices.ComImport()]
-            [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
+[System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
 public class WTDItemClass : SAPbobsCOM.IWTDItem, SAPbobsCOM.WTDItem
 {
 	[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -209,7 +209,7 @@ public class WTGroupsClass : SAPbobsCOM.IWTGroups, SAPbobsCOM.WTGroups
 [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 [System.Runtime.InteropServices.Guid("000DE7D3-9F70-4BA6-BDE0-F4FFFDD7813E")]
 [System.Runtime.InteropServices.ComImport()]
-            [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
+[System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
 public class WarehouseLocationsClass : SAPbobsCOM.IWarehouseLocations, SAPbobsCOM.WarehouseLocations
 {
 	[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
